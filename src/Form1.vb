@@ -425,16 +425,16 @@ Public Class Form1
         Dim upgrade As New WebClient
         ' The upgrade flag is fetched first. A failure here stops both the end-of-support link and
         ' the end-of-support flag from being read.
-        Dim upgg As String = upgrade.DownloadString("https://updates.example/upgrade.txt")
-        Dim unpurp As String = reason.DownloadString("https://updates.example/unsupported%20link.txt")
-        Dim ursstate As String = checkup.DownloadString("https://updates.example/unsupported.txt")
+        Dim upgg As String = upgrade.DownloadString(My.Settings.UpdateServer & "upgrade.txt")
+        Dim unpurp As String = reason.DownloadString(My.Settings.UpdateServer & "unsupported%20link.txt")
+        Dim ursstate As String = checkup.DownloadString(My.Settings.UpdateServer & "unsupported.txt")
         ' The reply must equal "true" exactly. A trailing newline, spaces or any other text counts
         ' as not true, and no message is shown.
         If ursstate = "true" Then
 
             ' The downloaded text is appended after a line break, so the message shows it on its
             ' own line.
-            MsgBox("Store n'est plus supporté. Mettez à jour vers Xalyus Store gratuiement et simplement :" & vbNewLine & unpurp, MsgBoxStyle.Information, MsgBoxStyle.OkOnly)
+            MsgBox("Store n'est plus supporté. Mettez à jour vers Xalyus Store gratuiement et simplement :" & vbNewLine & unpurp, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly)
 
         End If
         If upgg = "true" Then

@@ -1,0 +1,3 @@
+Public Class HomeP1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class HomeP2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class LABS
+
+End Class

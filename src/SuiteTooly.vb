@@ -1,0 +1,3 @@
+Public Class SuiteTooly
+
+End Class

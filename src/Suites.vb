@@ -1,0 +1,3 @@
+Public Class Suites
+
+End Class

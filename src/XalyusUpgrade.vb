@@ -1,0 +1,3 @@
+Public Class XalyusUpgrade
+
+End Class
