@@ -1,0 +1,95 @@
+Imports System.Net
+Imports System.Reflection
+Imports System.Threading
+Imports Store
+
+''' <summary>
+''' Runs Form1 as My.Application does: the default instance that My.Forms holds, shown so that
+''' Form1_Load runs its start-up checks against an update server made here on 127.0.0.1.
+''' </summary>
+Public Class FormTests
+    Implements IDisposable
+
+    Private ReadOnly server As New HttpListener
+    Private ReadOnly files As New Dictionary(Of String, String) From {
+        {"upgrade.txt", "false"}, {"unsupported link.txt", "https://updates.example/"}, {"unsupported.txt", "false"}}
+
+    Public Sub New()
+        Dim free As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        free.Start()
+        Dim url As String = "http://127.0.0.1:" & CType(free.LocalEndpoint, IPEndPoint).Port & "/"
+        free.Stop()
+        server.Prefixes.Add(url)
+        server.Start()
+        Dim serving As New Thread(AddressOf Serve) With {.IsBackground = True}
+        serving.Start()
+        Store.My.MySettings.Default.UpdateServer = url
+        Store.My.MySettings.Default.DarkTheme = "0"
+    End Sub
+
+    Private Sub Serve()
+        Try
+            While True
+                Dim context As HttpListenerContext = server.GetContext()
+                Dim body As String = Nothing
+                If files.TryGetValue(Uri.UnescapeDataString(context.Request.Url.AbsolutePath.Substring(1)), body) Then
+                    Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(body)
+                    context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                Else
+                    context.Response.StatusCode = 404
+                End If
+                context.Response.Close()
+            End While
+        Catch ex As Exception When Not server.IsListening
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Store.My.MyProject.Forms.Form1 = Nothing
+        server.Close()
+    End Sub
+
+    Private Function Shown() As Form1
+        Dim form As Form1 = Store.My.MyProject.Forms.Form1
+        form.Show()
+        Return form
+    End Function
+
+    Private Shared Function Pages(form As Form1) As Control()
+        Return {form.HomeP11, form.HomeP21, form.Nouveautés2, form.Suites1, form.Labs1, form.About1, form.SuiteTooly1, form.XalyusUpgrade1}
+    End Function
+
+    <Fact>
+    Public Sub OpensOnTheHomePage()
+        Dim form As Form1 = Shown()
+        Assert.Equal("Elvemex Corporation - Store", form.Text)
+        Assert.Equal({CType(form.HomeP11, Control)}, Pages(form).Where(Function(page) page.Visible))
+        Assert.Equal({form.Label1.Left, form.Label1.Width}, {form.Panel1.Left, form.Panel1.Width})
+        Assert.Equal({form.Label5.Left, form.Label5.Width}, {form.Panel2.Left, form.Panel2.Width})
+        Assert.Contains("administrateur", form.About1.Label5.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("true", True)>
+    <InlineData("true" & vbLf, False)>
+    Public Sub ShowsTheBannerOnlyWhenTheFlagIsExactlyTrue(upgrade As String, banner As Boolean)
+        files("upgrade.txt") = upgrade
+        Assert.Equal(banner, Shown().XalyusUpgrade1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AServerThatDoesNotAnswerStopsTheChecks()
+        files("upgrade.txt") = "true"
+        files.Remove("unsupported link.txt")
+        files.Remove("unsupported.txt")
+        Dim raised As Exception = Nothing
+        Dim handler As ThreadExceptionEventHandler = Sub(sender, e) raised = e.Exception
+        AddHandler Application.ThreadException, handler
+        Try
+            Assert.False(Shown().XalyusUpgrade1.Visible)
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.IsType(Of WebException)(raised)
+    End Sub
+End Class
