@@ -55,15 +55,21 @@ Public Class FormTests
         Return form
     End Function
 
-    Private Shared Function Pages(form As Form1) As Control()
-        Return {form.HomeP11, form.HomeP21, form.Nouveautés2, form.Suites1, form.Labs1, form.About1, form.SuiteTooly1, form.XalyusUpgrade1}
+    ''' <summary>Raises a control's event as a user's click does, through its protected On... method.</summary>
+    Private Shared Sub Raise(control As Control, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    Private Shared Function ShownPages(form As Form1) As String()
+        Dim pages As Control() = {form.HomeP11, form.HomeP21, form.Nouveautés2, form.Suites1, form.Labs1, form.About1, form.SuiteTooly1, form.XalyusUpgrade1}
+        Return pages.Where(Function(page) page.Visible).Select(Function(page) page.Name).ToArray()
     End Function
 
     <Fact>
     Public Sub OpensOnTheHomePage()
         Dim form As Form1 = Shown()
         Assert.Equal("Elvemex Corporation - Store", form.Text)
-        Assert.Equal({CType(form.HomeP11, Control)}, Pages(form).Where(Function(page) page.Visible))
+        Assert.Equal({"HomeP11"}, ShownPages(form))
         Assert.Equal({form.Label1.Left, form.Label1.Width}, {form.Panel1.Left, form.Panel1.Width})
         Assert.Equal({form.Label5.Left, form.Label5.Width}, {form.Panel2.Left, form.Panel2.Width})
         Assert.Contains("administrateur", form.About1.Label5.Text)
@@ -91,5 +97,41 @@ Public Class FormTests
             RemoveHandler Application.ThreadException, handler
         End Try
         Assert.IsType(Of WebException)(raised)
+    End Sub
+
+    <Theory>
+    <InlineData("Label1", "HomeP11")>
+    <InlineData("Label2", "Nouveautés2")>
+    <InlineData("Label6", "Suites1")>
+    <InlineData("Label8", "Labs1")>
+    <InlineData("Label3", "About1")>
+    Public Sub ATabShowsItsPageAloneAndMovesTheBar(tab As String, page As String)
+        Dim form As Form1 = Shown()
+        Dim label As Label = form.Controls(tab)
+        Raise(form.Label6, "OnClick", EventArgs.Empty)
+        Raise(label, "OnClick", EventArgs.Empty)
+        Assert.Equal({page}, ShownPages(form))
+        Assert.Equal({label.Left, label.Width}, {form.Panel1.Left, form.Panel1.Width})
+    End Sub
+
+    <Fact>
+    Public Sub PageTwoAndBackToPageOne()
+        Dim form As Form1 = Shown()
+        Raise(form.Label7, "OnClick", EventArgs.Empty)
+        Assert.Equal({"HomeP21"}, ShownPages(form))
+        Assert.Equal({form.Label7.Left, form.Label7.Width}, {form.Panel2.Left, form.Panel2.Width})
+        Raise(form.Label5, "OnClick", EventArgs.Empty)
+        Assert.Equal({"HomeP11"}, ShownPages(form))
+        Assert.Equal({form.Label5.Left, form.Label5.Width}, {form.Panel2.Left, form.Panel2.Width})
+    End Sub
+
+    <Fact>
+    Public Sub TheToolyPageOpensFromSuitesAndItsArrowReturns()
+        Dim form As Form1 = Shown()
+        Raise(form.Label6, "OnClick", EventArgs.Empty)
+        Raise(form.Suites1.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.Suites1.LinkLabel1.Links(0)))
+        Assert.Equal({"SuiteTooly1"}, ShownPages(form))
+        Raise(form.SuiteTooly1.PictureBox1, "OnClick", EventArgs.Empty)
+        Assert.Equal({"Suites1"}, ShownPages(form))
     End Sub
 End Class
