@@ -134,4 +134,27 @@ Public Class FormTests
         Raise(form.SuiteTooly1.PictureBox1, "OnClick", EventArgs.Empty)
         Assert.Equal({"Suites1"}, ShownPages(form))
     End Sub
+
+    <Fact>
+    Public Sub TheBoxSwitchesTheTheme()
+        Dim form As Form1 = Shown()
+        Dim page As Color = Color.FromArgb(50, 50, 62)
+        form.About1.CheckBox2.Checked = True
+        Assert.Equal({page, page, Color.White}, {form.BackColor, form.Suites1.BackColor, form.Nouveautés2.Label1.ForeColor})
+        Assert.Equal("1", Store.My.MySettings.Default.DarkTheme)
+        form.About1.CheckBox2.Checked = False
+        Assert.Equal({Color.White, Color.White, Color.Black}, {form.BackColor, form.Suites1.BackColor, form.Nouveautés2.Label1.ForeColor})
+        Assert.Equal("0", Store.My.MySettings.Default.DarkTheme)
+    End Sub
+
+    <Theory>
+    <InlineData("1", True)>
+    <InlineData("", False)>
+    Public Sub OpensInTheSavedTheme(saved As String, dark As Boolean)
+        Store.My.MySettings.Default.DarkTheme = saved
+        Dim form As Form1 = Shown()
+        Assert.Equal(dark, form.About1.CheckBox2.Checked)
+        Assert.Equal(If(dark, Color.FromArgb(50, 50, 62), Color.White), form.HomeP11.BackColor)
+        Assert.Equal(If(dark, Color.White, Color.Black), form.Nouveautés2.Label1.ForeColor)
+    End Sub
 End Class
