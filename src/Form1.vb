@@ -419,31 +419,34 @@ Public Class Form1
         End If
         ' The three downloads run one after another while the form is still loading. Each one
         ' blocks until the reply arrives. If a request fails, DownloadString raises a
-        ' WebException, and the requests and checks after it do not run.
-        Dim checkup As New WebClient
-        Dim reason As New WebClient
-        Dim upgrade As New WebClient
-        ' The upgrade flag is fetched first. A failure here stops both the end-of-support link and
-        ' the end-of-support flag from being read.
-        Dim upgg As String = upgrade.DownloadString(My.Settings.UpdateServer & "upgrade.txt")
-        Dim unpurp As String = reason.DownloadString(My.Settings.UpdateServer & "unsupported%20link.txt")
-        Dim ursstate As String = checkup.DownloadString(My.Settings.UpdateServer & "unsupported.txt")
-        ' The reply must equal "true" exactly. A trailing newline, spaces or any other text counts
-        ' as not true, and no message is shown.
-        If ursstate = "true" Then
+        ' WebException, and the requests and checks after it do not run: the form opens with
+        ' neither the end-of-support message nor the banner.
+        Using checkup As New WebClient, reason As New WebClient, upgrade As New WebClient
+            Try
+                ' The upgrade flag is fetched first. A failure here stops both the end-of-support link and
+                ' the end-of-support flag from being read.
+                Dim upgg As String = upgrade.DownloadString(My.Settings.UpdateServer & "upgrade.txt")
+                Dim unpurp As String = reason.DownloadString(My.Settings.UpdateServer & "unsupported%20link.txt")
+                Dim ursstate As String = checkup.DownloadString(My.Settings.UpdateServer & "unsupported.txt")
+                ' The reply must equal "true" exactly. A trailing newline, spaces or any other text counts
+                ' as not true, and no message is shown.
+                If ursstate = "true" Then
 
-            ' The downloaded text is appended after a line break, so the message shows it on its
-            ' own line.
-            MsgBox("Store n'est plus supporté. Mettez à jour vers Xalyus Store gratuiement et simplement :" & vbNewLine & unpurp, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly)
+                    ' The downloaded text is appended after a line break, so the message shows it on its
+                    ' own line.
+                    MsgBox("Store n'est plus supporté. Mettez à jour vers Xalyus Store gratuiement et simplement :" & vbNewLine & unpurp, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly)
 
-        End If
-        If upgg = "true" Then
-            ' The upgrade banner sits at (0,46), over the top of whatever page is showing. It was
-            ' added first to the form's Controls, so it stays in front of every page.
-            XalyusUpgrade1.Visible = True
+                End If
+                If upgg = "true" Then
+                    ' The upgrade banner sits at (0,46), over the top of whatever page is showing. It was
+                    ' added first to the form's Controls, so it stays in front of every page.
+                    XalyusUpgrade1.Visible = True
 
 
-        End If
+                End If
+            Catch ex As WebException
+            End Try
+        End Using
     End Sub
     ''' <summary>
     ''' Tab handler pattern: move Panel1 under the clicked label, show one page, hide the other six.

@@ -84,19 +84,18 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub AServerThatDoesNotAnswerStopsTheChecks()
+    Public Sub OpensWithoutTheChecksWhenTheServerIsUnreachable()
         files("upgrade.txt") = "true"
-        files.Remove("unsupported link.txt")
-        files.Remove("unsupported.txt")
+        server.Stop()
         Dim raised As Exception = Nothing
         Dim handler As ThreadExceptionEventHandler = Sub(sender, e) raised = e.Exception
         AddHandler Application.ThreadException, handler
         Try
-            Assert.False(Shown().XalyusUpgrade1.Visible)
+            Assert.Equal({"HomeP11"}, ShownPages(Shown()))
         Finally
             RemoveHandler Application.ThreadException, handler
         End Try
-        Assert.IsType(Of WebException)(raised)
+        Assert.Null(raised)
     End Sub
 
     <Theory>
