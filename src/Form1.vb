@@ -425,19 +425,19 @@ Public Class Form1
             Try
                 ' The upgrade flag is fetched first. A failure here stops both the end-of-support link and
                 ' the end-of-support flag from being read.
-                Dim upgg As String = upgrade.DownloadString(My.Settings.UpdateServer & "upgrade.txt")
-                Dim unpurp As String = reason.DownloadString(My.Settings.UpdateServer & "unsupported%20link.txt")
-                Dim ursstate As String = checkup.DownloadString(My.Settings.UpdateServer & "unsupported.txt")
+                Dim upgradeFlag As String = upgrade.DownloadString(My.Settings.UpdateServer & "upgrade.txt")
+                Dim unsupportedLink As String = reason.DownloadString(My.Settings.UpdateServer & "unsupported%20link.txt")
+                Dim unsupportedFlag As String = checkup.DownloadString(My.Settings.UpdateServer & "unsupported.txt")
                 ' The reply must equal "true" exactly. A trailing newline, spaces or any other text counts
                 ' as not true, and no message is shown.
-                If ursstate = "true" Then
+                If unsupportedFlag = "true" Then
 
                     ' The downloaded text is appended after a line break, so the message shows it on its
                     ' own line.
-                    MsgBox("Store n'est plus supporté. Mettez à jour vers Xalyus Store gratuiement et simplement :" & vbNewLine & unpurp, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly)
+                    MsgBox("Store n'est plus supporté. Mettez à jour vers Xalyus Store gratuiement et simplement :" & vbNewLine & unsupportedLink, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly)
 
                 End If
-                If upgg = "true" Then
+                If upgradeFlag = "true" Then
                     ' The upgrade banner sits at (0,46), over the top of whatever page is showing. It was
                     ' added first to the form's Controls, so it stays in front of every page.
                     XalyusUpgrade1.Visible = True
