@@ -298,8 +298,8 @@ Public Class Form1
         Suites1.LinkLabel1.BackColor = Color.White
         Suites1.LinkLabel2.BackColor = Color.White
         ' Restores the blue link color (0,120,215) that themedark replaced with white.
-        Suites1.LinkLabel1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(215, Byte), Integer))
-        Suites1.LinkLabel2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(215, Byte), Integer))
+        Suites1.LinkLabel1.ForeColor = Color.FromArgb(0, 120, 215)
+        Suites1.LinkLabel2.ForeColor = Color.FromArgb(0, 120, 215)
         Suites1.PictureBox5.BackColor = Color.White
         Suites1.PictureBox10.BackColor = Color.White
         Suites1.PictureBox9.BackColor = Color.White
@@ -316,8 +316,8 @@ Public Class Form1
         Suites1.Label10.BackColor = Color.White
         ' Same blue as the links. On this page the buttons are blue under the light theme, not
         ' white as on Labs1 and Nouveautés2.
-        Suites1.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(215, Byte), Integer))
-        Suites1.Button5.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(215, Byte), Integer))
+        Suites1.Button1.BackColor = Color.FromArgb(0, 120, 215)
+        Suites1.Button5.BackColor = Color.FromArgb(0, 120, 215)
         Suites1.BackColor = Color.White
         HomeP21.BackColor = Color.White
         HomeP21.Label14.ForeColor = Color.Black
